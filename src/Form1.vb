@@ -60,7 +60,7 @@ Public Class Form1
     ' 設定ダイアログ
     Private Sub 設定ToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles 設定ToolStripMenuItem.Click
         Dim Form As New Form2
-        Dim results As DialogResult = Form.ShowDialog()
+        Form.ShowDialog()
         Form.Dispose()
 
     End Sub
